@@ -643,6 +643,8 @@ Public Class Timer
                 _MonClientTcp.Connect(txtAdresseCp540.Text, CInt(txtportCP540.Text))
                 ' Démarage du thread d'écoute
                 _ThreadReception = New Thread(New ThreadStart(AddressOf Me.EcouterPortTcp))
+                ' A background thread, so the program still ends when Main closes while connected.
+                _ThreadReception.IsBackground = True
                 ' The client must be assigned before the thread starts, since EcouterPortTcp reads
                 ' _MonClientTcp on every pass.
                 _ThreadReception.Start()
@@ -667,6 +669,7 @@ Public Class Timer
                 _MonClientTcp2.Connect(txt2AdresseCp540.Text, CInt(txt2portCP540.Text))
                 ' Démarage du thread d'écoute
                 _ThreadReception2 = New Thread(New ThreadStart(AddressOf Me.EcouterPortTcp2))
+                _ThreadReception2.IsBackground = True
                 _ThreadReception2.Start()
                 EnvoyerDonnees2("#PL CHRONOPRINTER CONNECTED" + vbCrLf)
             Else
