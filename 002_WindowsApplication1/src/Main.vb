@@ -79,7 +79,8 @@ Public Class Main
     Private Sub EcrireVitesse(ByVal indice As Integer, ByVal debut As DataGridViewColumn, ByVal fin As DataGridViewColumn, ByVal resultat As DataGridViewColumn, ByVal distance As Decimal, ByVal enPieds As Boolean)
         Dim secondes As Double? = Ecart(indice, debut, fin)
         If secondes.HasValue Then
-            Dim vitesse As Double = If(enPieds, CDbl(distance) / 5280 / (secondes.Value / 3600), CDbl(distance) / 1000 / (secondes.Value / 3600))
+            ' Feet per second times 3600 / 5280 give mph; meters per second times 3.6 give km/h.
+            Dim vitesse As Double = CDbl(distance) / secondes.Value * If(enPieds, 3600 / 5280, 3.6)
             DataGrid1.Rows(indice).Cells(resultat.Index).Value = vitesse.ToString("0.00", CultureInfo.InvariantCulture)
         End If
     End Sub

@@ -13,9 +13,7 @@ Public Class AppareilsTests
 
     <SetUp>
     Public Sub Ouvrir()
-        Forms.Main.Show()
-        Forms.Main.DataGrid1.Rows.Clear()
-        Forms.Main._Buffer.Clear()
+        ViderMain()
         Forms.Timer.Show()
         _Ecoute = New TcpListener(IPAddress.Loopback, 0)
         _Ecoute.Start()

@@ -31,6 +31,15 @@ Module Ecran
         Return condition()
     End Function
 
+    ''' <summary>
+    ''' Shows Main with an empty grid and receive buffer, as at the program's start.
+    ''' </summary>
+    Public Sub ViderMain()
+        Forms.Main.Show()
+        Forms.Main.DataGrid1.Rows.Clear()
+        Forms.Main._Buffer.Clear()
+    End Sub
+
     Public Function Cellule(ByVal colonne As DataGridViewColumn, Optional ByVal ligne As Integer = 0) As Object
         Return Forms.Main.DataGrid1.Rows(ligne).Cells(colonne.Index).Value
     End Function

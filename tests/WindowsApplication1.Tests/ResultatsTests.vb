@@ -6,9 +6,7 @@ Public Class ResultatsTests
 
     <SetUp>
     Public Sub Vider()
-        Forms.Main.Show()
-        Forms.Main.DataGrid1.Rows.Clear()
-        Forms.Main._Buffer.Clear()
+        ViderMain()
     End Sub
 
     <Test>
