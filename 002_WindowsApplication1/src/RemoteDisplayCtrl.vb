@@ -27,12 +27,16 @@ Public Class RemoteDisplayCtrl
         Dim result As DialogResult = RemoteDisplay.OpenFileDialog1.ShowDialog()
         If (result = DialogResult.OK) Then
             If RemoteDisplay.OpenFileDialog1.FileName IsNot Nothing Or RemoteDisplay.OpenFileDialog1.FileName <> String.Empty Then
+                ' The pictures replaced are disposed once the new ones are in, which frees their files.
+                Dim ancienne As Image = RemoteDisplay.PictureBoxPerso1.BackgroundImage, ancienneApercu As Image = PictureBox1.BackgroundImage
                 RemoteDisplay.PictureBoxPerso1.BackgroundImage = Image.FromFile(RemoteDisplay.OpenFileDialog1.FileName)
                 RemoteDisplay.PictureBoxPerso1.BackgroundImageLayout = ImageLayout.Zoom
                 ' Each box loads its own Image from the file, so the preview and the display never
                 ' share one object.
                 PictureBox1.BackgroundImage = Image.FromFile(RemoteDisplay.OpenFileDialog1.FileName)
                 PictureBox1.BackgroundImageLayout = ImageLayout.Zoom
+                If ancienne IsNot Nothing Then ancienne.Dispose()
+                If ancienneApercu IsNot Nothing Then ancienneApercu.Dispose()
             End If
         End If
     End Sub
@@ -41,10 +45,13 @@ Public Class RemoteDisplayCtrl
         Dim result As DialogResult = RemoteDisplay.OpenFileDialog1.ShowDialog()
         If (result = DialogResult.OK) Then
             If RemoteDisplay.OpenFileDialog1.FileName IsNot Nothing Or RemoteDisplay.OpenFileDialog1.FileName <> String.Empty Then
+                Dim ancienne As Image = RemoteDisplay.PictureBoxPerso2.BackgroundImage, ancienneApercu As Image = PictureBox2.BackgroundImage
                 RemoteDisplay.PictureBoxPerso2.BackgroundImage = Image.FromFile(RemoteDisplay.OpenFileDialog1.FileName)
                 RemoteDisplay.PictureBoxPerso2.BackgroundImageLayout = ImageLayout.Zoom
                 PictureBox2.BackgroundImage = Image.FromFile(RemoteDisplay.OpenFileDialog1.FileName)
                 PictureBox2.BackgroundImageLayout = ImageLayout.Zoom
+                If ancienne IsNot Nothing Then ancienne.Dispose()
+                If ancienneApercu IsNot Nothing Then ancienneApercu.Dispose()
             End If
         End If
     End Sub
@@ -68,10 +75,13 @@ Public Class RemoteDisplayCtrl
         Dim result As DialogResult = RemoteDisplay.OpenFileDialog1.ShowDialog()
         If (result = DialogResult.OK) Then
             If RemoteDisplay.OpenFileDialog1.FileName IsNot Nothing Or RemoteDisplay.OpenFileDialog1.FileName <> String.Empty Then
+                Dim ancienne As Image = RemoteDisplay.PictureBoxPerso3.BackgroundImage, ancienneApercu As Image = PictureBox3.BackgroundImage
                 RemoteDisplay.PictureBoxPerso3.BackgroundImage = Image.FromFile(RemoteDisplay.OpenFileDialog1.FileName)
                 RemoteDisplay.PictureBoxPerso3.BackgroundImageLayout = ImageLayout.Zoom
                 PictureBox3.BackgroundImage = Image.FromFile(RemoteDisplay.OpenFileDialog1.FileName)
                 PictureBox3.BackgroundImageLayout = ImageLayout.Zoom
+                If ancienne IsNot Nothing Then ancienne.Dispose()
+                If ancienneApercu IsNot Nothing Then ancienneApercu.Dispose()
             End If
         End If
     End Sub

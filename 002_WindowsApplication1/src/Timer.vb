@@ -5,8 +5,9 @@ Imports System.Threading
 
 ''' <summary>
 ''' Settings window for the two timing devices. Each device has its own TcpClient and listener
-''' thread, but both append to the same Main._Buffer and fill the same grid, so every timing setting
-''' names both a channel (0 to 8) and the device (1 or 2) it must come from.
+''' thread and its own buffer (Main._Buffer for device 1, _Buffer for device 2), but both fill the
+''' same grid, so every timing setting names both a channel (0 to 8) and the device (1 or 2) it must
+''' come from.
 ''' </summary>
 Public Class Timer
 
@@ -62,11 +63,14 @@ Public Class Timer
         ' Déclaration d'un tableau d'octets
         Dim bytes As Byte() = New Byte(((1024 * 2)) - 1) {}
         While True
-            ' Errors are swallowed so one bad read or parse does not end the loop. Abort still
-            ' stops it, because a ThreadAbortException is raised again at the end of the Catch.
+            ' A bad parse is swallowed and does not end the loop. A closed or broken link does,
+            ' since every later read would fail the same way. Abort also stops it, because a
+            ' ThreadAbortException is raised again at the end of the Catch.
             Try
                 ' réceptionner les octets
                 Dim i As Integer = _MonClientTcp.GetStream.Read(bytes, 0, bytes.Length)
+                ' Zero bytes: the device has closed its end.
+                If i = 0 Then Exit While
                 ' Décoder les données sous forme de string
                 Dim Texte As String = Encoding.UTF8.GetString(bytes, 0, i)
                 ' Afficher ces données
@@ -75,6 +79,10 @@ Public Class Timer
                 ' and parsing for this device never overlap. Invoke needs the form handle, which
                 ' is why a user close only hides the form.
                 Me.Invoke(d, New Object() {Texte})
+            Catch ex As IOException
+                Exit While
+            Catch ex As ObjectDisposedException
+                Exit While
             Catch ex As Exception
             End Try
         End While
@@ -89,11 +97,16 @@ Public Class Timer
             Try
                 ' réceptionner les octets
                 Dim i As Integer = _MonClientTcp2.GetStream.Read(bytes, 0, bytes.Length)
+                If i = 0 Then Exit While
                 ' Décoder les données sous forme de string
                 Dim Texte As String = Encoding.UTF8.GetString(bytes, 0, i)
                 ' Afficher ces données
                 Dim d As New SetTextCallback(AddressOf ReceivedText2)
                 Me.Invoke(d, New Object() {Texte})
+            Catch ex As IOException
+                Exit While
+            Catch ex As ObjectDisposedException
+                Exit While
             Catch ex As Exception
             End Try
         End While
@@ -135,9 +148,10 @@ Public Class Timer
                     If i >= 1 Then
                         ' "TN" marks a timing frame, and its start is kept until the line feed. A
                         ' later "TN" before that line feed moves the start, so only the last
-                        ' prefix counts.
+                        ' prefix counts. It also ends the skip that an earlier "&P" frame set.
                         If Main._Buffer(i - 1) = "T"c Then
                             DebutTrame = i - 1
+                            estPrefixeTrame = False
 
                         End If
                     End If
@@ -170,15 +184,15 @@ Public Class Timer
 
                         ' traitement de la trame
 
-                        If estPrefixeTrame Then
+                        If estPrefixeTrame OrElse trameComplete.Length < 29 Then
                         Else
 
                             ' trameComplete stops two characters short of the line feed, so it
                             ' drops the line feed and the character before it, usually a CR. With
-                            ' "TN" at 0 and the line feed at 40, it holds characters 0 to 38. It
-                            ' must hold at least 29 characters, or Substring(15, 14) throws. A
-                            ' non-digit at position 14 leaves canal at 0, which matches any
-                            ' channel selector set to 0.
+                            ' "TN" at 0 and the line feed at 40, it holds characters 0 to 38. A
+                            ' frame of fewer than 29 characters has no time at 15 to 28 and is
+                            ' skipped above, like an "&P" frame. A non-digit at position 14 leaves
+                            ' canal at 0, which matches any channel selector set to 0.
                             Integer.TryParse(trameComplete.Substring(14, 1), canal)
                             Integer.TryParse(trameComplete.Substring(13, 1), event1)
                             ' The time is the 14 characters from 15 to 28. It is stored in the
@@ -342,8 +356,6 @@ Public Class Timer
                                 Main.DataGrid1.Rows(indice).Cells(Main.ColL1ST.Index).Value = valeur
                                 Main.CalculerTempsnet(indice)
                                 DebutTrame = -1
-                                ' The speed branches also clear the "&P" flag, so "TN" frames
-                                ' later in this pass are parsed again.
                                 estPrefixeTrame = False
 
                             ElseIf canal = CInt(UpDownLANE2Speed.Value) And UpDownTimerLane2Speed.Value = 1 Then
@@ -394,7 +406,7 @@ Public Class Timer
             Me.Invoke(d, New Object() {Texte})
         Else
             ' chaque chaine reçue sera concaténée dans ce buffer
-            Main._Buffer.Append(Texte)
+            _Buffer.Append(Texte)
 
             ' indice courant dans le buffer
             Dim i As Integer
@@ -413,22 +425,23 @@ Public Class Timer
 
 
             ' On parcourt le buffer caractère par caractère
-            For i = 0 To Main._Buffer.Length - 1
+            For i = 0 To _Buffer.Length - 1
                 ' Lettre 'N'
-                If Main._Buffer(i) = "N"c Then
+                If _Buffer(i) = "N"c Then
                     ' on vérifie si c'est un préfixe de trame
                     If i >= 1 Then
-                        If Main._Buffer(i - 1) = "T"c Then
+                        If _Buffer(i - 1) = "T"c Then
                             DebutTrame = i - 1
+                            estPrefixeTrame = False
 
                         End If
                     End If
                 Else
-                    If Main._Buffer(i) = "P"c Then
+                    If _Buffer(i) = "P"c Then
 
                         ' on vérifie si c'est un préfixe de trame
                         If i >= 1 Then
-                            If Main._Buffer(i - 1) = "&"c Then
+                            If _Buffer(i - 1) = "&"c Then
                                 DebutTrame = i - 1
                                 estPrefixeTrame = True
 
@@ -437,18 +450,18 @@ Public Class Timer
                     End If
 
                 End If
-                If Main._Buffer(i) = ControlChars.Lf Then
+                If _Buffer(i) = ControlChars.Lf Then
                     ' On a trouver un 'Retour à la ligne' , donc meme fin de trame
                     FinTrame = i
                     ' On a trouvé un début et une fin de trame => On peut la traiter
                     If DebutTrame <> -1 Then
 
                         ' Creation de la string correspondant à la trame complete reçue
-                        Dim trameComplete As String = Main._Buffer.ToString(DebutTrame, FinTrame - DebutTrame - 1)
+                        Dim trameComplete As String = _Buffer.ToString(DebutTrame, FinTrame - DebutTrame - 1)
 
                         ' traitement de la trame
 
-                        If estPrefixeTrame Then
+                        If estPrefixeTrame OrElse trameComplete.Length < 29 Then
                         Else
 
                             Integer.TryParse(trameComplete.Substring(14, 1), canal)
@@ -625,19 +638,21 @@ Public Class Timer
 
             ' Trame complete traitée, on la vire 
             If FinTrame <> -1 Then
-                Main._Buffer.Remove(0, FinTrame + 1)
+                _Buffer.Remove(0, FinTrame + 1)
 
             End If
         End If
     End Sub
     ''' <summary>
     ''' Connects device 1 only when there is no client or the client reports it is not connected. A
-    ''' non-numeric port makes CInt throw and shows the error box, as a refused connection does.
+    ''' dropped client and its listener are released first, as Disconnect does. A non-numeric port
+    ''' makes CInt throw and shows the error box, as a refused connection does.
     ''' </summary>
     Private Sub btOuvrirConnexionTcp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOuvrirConnexionTcp.Click
         ' Ouverture d'un port de connexion, et écoute sur ce même port
         Try
             If (_MonClientTcp Is Nothing OrElse _MonClientTcp.Connected = False) Then
+                btDeconnecterTcp_Click(sender, e)
                 _MonClientTcp = New Sockets.TcpClient
                 ' Connect blocks the UI thread until it succeeds or fails.
                 _MonClientTcp.Connect(txtAdresseCp540.Text, CInt(txtportCP540.Text))
@@ -665,6 +680,7 @@ Public Class Timer
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOuvrirConnexionTcp2.Click
         Try
             If (_MonClientTcp2 Is Nothing OrElse _MonClientTcp2.Connected = False) Then
+                btDeconnecterTcp2_Click(sender, e)
                 _MonClientTcp2 = New Sockets.TcpClient
                 _MonClientTcp2.Connect(txt2AdresseCp540.Text, CInt(txt2portCP540.Text))
                 ' Démarage du thread d'écoute

@@ -58,6 +58,23 @@ Public Class AppareilsTests
                 Assert.IsNull(timer._MonClientTcp)
             End Using
         Next
+
+        ' The device resets the link: the listener ends, and Connect releases the dropped client
+        ' before it connects again.
+        timer.btOuvrirConnexionTcp.PerformClick()
+        Dim ancien As TcpClient = timer._MonClientTcp
+        Dim coupe As Socket = _Ecoute.AcceptSocket()
+        coupe.LingerState = New LingerOption(True, 0)
+        coupe.Close()
+        Assert.IsTrue(Attendre(Function() Not timer._ThreadReception.IsAlive))
+        timer.btOuvrirConnexionTcp.PerformClick()
+        Assert.Throws(Of ObjectDisposedException)(Sub() ancien.GetStream())
+        ' The device closes its end: the listener ends.
+        Using appareil As StreamReader = Accepter()
+            Assert.AreEqual("#PL CHRONOPRINTER CONNECTED", appareil.ReadLine())
+        End Using
+        Assert.IsTrue(Attendre(Function() Not timer._ThreadReception.IsAlive))
+        timer.btDeconnecterTcp.PerformClick()
     End Sub
 
     <Test>
@@ -81,6 +98,14 @@ Public Class AppareilsTests
                 timer.btDeconnecterTcp2.PerformClick()
                 Assert.AreEqual("#PL TIMER 2 DISCONNECTED", appareil.ReadLine())
             End Using
+
+            ' The device closes its end: device 2's listener ends too.
+            timer.btOuvrirConnexionTcp2.PerformClick()
+            Using appareil As StreamReader = Accepter()
+                Assert.AreEqual("#PL CHRONOPRINTER CONNECTED", appareil.ReadLine())
+            End Using
+            Assert.IsTrue(Attendre(Function() Not timer._ThreadReception2.IsAlive))
+            timer.btDeconnecterTcp2.PerformClick()
         Finally
             timer.UpDownTimerLane2.Value = 1
         End Try

@@ -32,12 +32,13 @@ Module Ecran
     End Function
 
     ''' <summary>
-    ''' Shows Main with an empty grid and receive buffer, as at the program's start.
+    ''' Shows Main with an empty grid and receive buffers, as at the program's start.
     ''' </summary>
     Public Sub ViderMain()
         Forms.Main.Show()
         Forms.Main.DataGrid1.Rows.Clear()
         Forms.Main._Buffer.Clear()
+        Forms.Timer._Buffer.Clear()
     End Sub
 
     Public Function Cellule(ByVal colonne As DataGridViewColumn, Optional ByVal ligne As Integer = 0) As Object

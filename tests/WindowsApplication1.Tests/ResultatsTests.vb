@@ -42,11 +42,22 @@ Public Class ResultatsTests
         Forms.Timer.ReceivedText("&P 0099      12 12:00:09.0000" & vbCrLf)
         Forms.Timer.ReceivedText(t.Substring(0, 10))
         Assert.AreEqual(0, Forms.Main.DataGrid1.RowCount)
+        ' Device 2's text, read between the two halves, goes to its own buffer.
+        Forms.Timer.ReceivedText2(Trame("0034", 5, "12:00:00.5000"))
 
         Forms.Timer.ReceivedText(t.Substring(10))
         Assert.AreEqual(1, Forms.Main.DataGrid1.RowCount)
         Assert.AreEqual(" 12:00:00.2500", Cellule(Forms.Main.colStartLine1))
         Assert.AreEqual("0012", Cellule(Forms.Main.Starter1))
+
+        ' In one read, an "&P" frame skips only itself.
+        Forms.Timer.ReceivedText("&P 0099      15 12:00:09.0000" & vbCrLf & Trame("0034", 5, "12:00:00.5000"))
+        Assert.AreEqual(" 12:00:00.5000", Cellule(Forms.Main.colStartLine2))
+
+        ' A frame too short to hold a time is skipped, and the frames after it are still read.
+        Forms.Timer.ReceivedText("TN 0000" & vbCrLf)
+        Forms.Timer.ReceivedText(Trame("0000", 1, "12:00:00.0000"))
+        Assert.AreEqual(" 12:00:00.0000", Cellule(Forms.Main.colStart))
     End Sub
 
     <Test>
