@@ -5,7 +5,7 @@
 Public Class Main
 
     ''' <summary>
-    ''' Receive buffer shared by the parsers of both devices, Timer.ReceivedText and ReceivedText2.
+    ''' Receive buffer of device 1's parser, Timer.ReceivedText. Device 2's parser keeps Timer._Buffer.
     ''' </summary>
     Public _Buffer As New StringBuilder
 
