@@ -677,7 +677,7 @@ Public Class Timer
     ''' <summary>
     ''' Same as btOuvrirConnexionTcp_Click, for device 2.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOuvrirConnexionTcp2.Click
+    Private Sub btOuvrirConnexionTcp2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOuvrirConnexionTcp2.Click
         Try
             If (_MonClientTcp2 Is Nothing OrElse _MonClientTcp2.Connected = False) Then
                 btDeconnecterTcp2_Click(sender, e)
