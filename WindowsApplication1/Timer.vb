@@ -31,7 +31,7 @@ Public Class Timer
             ' Création d'un flux d'écriture
             Dim stm As Stream = _MonClientTcp.GetStream
             ' Transformation de mon message en un tableau de byte
-            Dim ba As [Byte]() = Encoding.UTF8.GetBytes(Chaine)
+            Dim ba As Byte() = Encoding.UTF8.GetBytes(Chaine)
             ' Ecriture des datas dans le flux
             stm.Write(ba, 0, ba.Length)
         Catch ex As Exception
@@ -46,7 +46,7 @@ Public Class Timer
             ' Création d'un flux d'écriture
             Dim stm As Stream = _MonClientTcp2.GetStream
             ' Transformation de mon message en un tableau de byte
-            Dim ba As [Byte]() = Encoding.UTF8.GetBytes(Chaine)
+            Dim ba As Byte() = Encoding.UTF8.GetBytes(Chaine)
             ' Ecriture des datas dans le flux
             stm.Write(ba, 0, ba.Length)
         Catch ex As Exception
@@ -61,7 +61,7 @@ Public Class Timer
     ''' </summary>
     Public Sub EcouterPortTcp()
         ' Déclaration d'un tableau d'octets
-        Dim bytes As Byte() = New Byte(((1024 * 2)) - 1) {}
+        Dim bytes As Byte() = New Byte(1024 * 2 - 1) {}
         While True
             ' A bad parse is swallowed and does not end the loop. A closed or broken link does,
             ' since every later read would fail the same way. Abort also stops it, because a
@@ -92,7 +92,7 @@ Public Class Timer
     ''' </summary>
     Public Sub EcouterPortTcp2()
         ' Déclaration d'un tableau d'octets
-        Dim bytes As Byte() = New Byte(((1024 * 2)) - 1) {}
+        Dim bytes As Byte() = New Byte(1024 * 2 - 1) {}
         While True
             Try
                 ' réceptionner les octets
