@@ -23,7 +23,7 @@ Partial Class RemoteDisplayCtrl
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(RemoteDisplayCtrl))
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.ButtonGenerate = New System.Windows.Forms.Button()
         Me.ComboScreen = New System.Windows.Forms.ComboBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.ButtonCustom1 = New System.Windows.Forms.Button()
@@ -33,7 +33,7 @@ Partial Class RemoteDisplayCtrl
         Me.PictureBoxLOGO = New System.Windows.Forms.PictureBox()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
         Me.PictureBox3 = New System.Windows.Forms.PictureBox()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.ButtonCustom3 = New System.Windows.Forms.Button()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
@@ -50,16 +50,16 @@ Partial Class RemoteDisplayCtrl
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
         '
-        'Button1
+        'ButtonGenerate
         '
-        Me.Button1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
-        Me.Button1.Location = New System.Drawing.Point(198, 170)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(117, 47)
-        Me.Button1.TabIndex = 0
-        Me.Button1.Text = "Generate"
-        Me.Button1.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.ButtonGenerate.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
+        Me.ButtonGenerate.Location = New System.Drawing.Point(198, 170)
+        Me.ButtonGenerate.Name = "ButtonGenerate"
+        Me.ButtonGenerate.Size = New System.Drawing.Size(117, 47)
+        Me.ButtonGenerate.TabIndex = 0
+        Me.ButtonGenerate.Text = "Generate"
+        Me.ButtonGenerate.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.ButtonGenerate.UseVisualStyleBackColor = True
         '
         'ComboScreen
         '
@@ -147,14 +147,14 @@ Partial Class RemoteDisplayCtrl
         Me.PictureBox3.TabIndex = 13
         Me.PictureBox3.TabStop = False
         '
-        'Button2
+        'ButtonCustom3
         '
-        Me.Button2.Location = New System.Drawing.Point(12, 110)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(106, 23)
-        Me.Button2.TabIndex = 14
-        Me.Button2.Text = "Custom picture 3"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.ButtonCustom3.Location = New System.Drawing.Point(12, 110)
+        Me.ButtonCustom3.Name = "ButtonCustom3"
+        Me.ButtonCustom3.Size = New System.Drawing.Size(106, 23)
+        Me.ButtonCustom3.TabIndex = 14
+        Me.ButtonCustom3.Text = "Custom picture 3"
+        Me.ButtonCustom3.UseVisualStyleBackColor = True
         '
         'Panel1
         '
@@ -231,10 +231,10 @@ Partial Class RemoteDisplayCtrl
         Me.BackgroundImage = My.Resources.Resources.BACKGROUND
         Me.ClientSize = New System.Drawing.Size(422, 230)
         Me.Controls.Add(Me.Label6)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.ButtonGenerate)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.ButtonCloseCtrl)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.ButtonCustom3)
         Me.Controls.Add(Me.PictureBoxLOGO)
         Me.Controls.Add(Me.ButtonCustom2)
         Me.Controls.Add(Me.ButtonCustom1)
@@ -257,7 +257,7 @@ Partial Class RemoteDisplayCtrl
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonGenerate As System.Windows.Forms.Button
     Friend WithEvents ComboScreen As System.Windows.Forms.ComboBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents ButtonCustom1 As System.Windows.Forms.Button
@@ -267,7 +267,7 @@ Partial Class RemoteDisplayCtrl
     Friend WithEvents PictureBoxLOGO As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonCustom3 As System.Windows.Forms.Button
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label

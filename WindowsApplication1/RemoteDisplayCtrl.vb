@@ -6,7 +6,7 @@ Option Explicit On
 ''' </summary>
 Public Class RemoteDisplayCtrl
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+    Private Sub ButtonGenerate_Click(sender As System.Object, e As System.EventArgs) Handles ButtonGenerate.Click
         ' SelectedIndex is -1 when nothing is picked, and the list always offers eight entries, so
         ' any entry past the monitors actually attached must be rejected here. Entry "1" maps to
         ' AllScreens(0).
@@ -71,7 +71,7 @@ Public Class RemoteDisplayCtrl
         RemoteDisplay.Close()
     End Sub
 
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+    Private Sub ButtonCustom3_Click(sender As System.Object, e As System.EventArgs) Handles ButtonCustom3.Click
         Dim result As DialogResult = RemoteDisplay.OpenFileDialog1.ShowDialog()
         If (result = DialogResult.OK) Then
             If RemoteDisplay.OpenFileDialog1.FileName IsNot Nothing Or RemoteDisplay.OpenFileDialog1.FileName <> String.Empty Then

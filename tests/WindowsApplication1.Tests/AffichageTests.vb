@@ -10,7 +10,7 @@ Public Class AffichageTests
         Dim ecran As Screen = Screen.AllScreens(0)
         ctrl.Show()
         ctrl.ComboScreen.SelectedIndex = 0
-        ctrl.Button1.PerformClick()
+        ctrl.ButtonGenerate.PerformClick()
         Dim affichage = Forms.RemoteDisplay
         Assert.IsTrue(affichage.Visible)
         Assert.AreEqual(FormStartPosition.Manual, affichage.StartPosition)
@@ -24,7 +24,7 @@ Public Class AffichageTests
         ctrl.ButtonCloseCtrl.PerformClick()
         Assert.IsFalse(affichage.Visible)
 
-        ctrl.Button1.PerformClick()
+        ctrl.ButtonGenerate.PerformClick()
         Assert.AreSame(affichage, Forms.RemoteDisplay)
         Assert.IsTrue(affichage.Visible)
         Assert.AreSame(image, affichage.PictureBoxPerso1.BackgroundImage)
